@@ -3,13 +3,13 @@ Public Class Form1
     Dim B7 As String, B6 As String, B5 As String, B4 As String, B3 As String, B2 As String, B1 As String, B0 As String
     Dim N1 As Byte
 
-    Private Sub NumericUpDown1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles H.ValueChanged
+    Private Sub H_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles H.ValueChanged
         N.Value = H.Value
 
         Bity()
     End Sub
 
-    Private Sub NumericUpDown2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles N.ValueChanged
+    Private Sub N_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles N.ValueChanged
         ' Setting H raises its ValueChanged, which calls Bity, so the bits refresh from either
         ' field. ValueChanged fires only when the value changes, so the two handlers stop after
         ' one round.
